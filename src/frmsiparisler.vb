@@ -88,7 +88,7 @@ Public Class frmsiparisler
 
         Dim tarih As Date = DateTime.Now
         Dim d2 = TextBox2.Text
-        Dim tarih2 = DateAdd("d", d2, tarih)
+        Dim tarih2 = DateAdd("d", Val(d2), tarih)
 
         TextBox1.Text = Format(tarih2, "yyyy/MM/dd")
         ' Must be cleared first, because listele indexes new rows from zero.
