@@ -107,6 +107,10 @@ Public Class Form11
         ' timer decides the receipt width.
         Dim _NewImage As Bitmap = New Bitmap(Panel1.Width, Panel1.Height)
         Panel1.DrawToBitmap(_NewImage, New Rectangle(0, 0, Panel1.Width, Panel1.Height))
+        ' Mono draws the panel without its children, so each visible child is drawn into its place.
+        For Each cocuk As Control In Panel1.Controls
+            If cocuk.Visible Then cocuk.DrawToBitmap(_NewImage, cocuk.Bounds)
+        Next
 
         e.Graphics.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
         e.Graphics.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
@@ -209,7 +213,7 @@ Public Class Form11
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        System.Diagnostics.Process.Start(txtkuryetelefon.Text)
+        System.Diagnostics.Process.Start("xdg-open", txtkuryetelefon.Text)
     End Sub
 
     Private Sub ÖnizlemeToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ÖnizlemeToolStripMenuItem3.Click
@@ -227,7 +231,7 @@ Public Class Form11
     Private Sub EWhatsappMesajiGonderToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EWhatsappMesajiGonderToolStripMenuItem.Click
         ' The text is empty when no courier matched during Load or hover.
         If txtkuryetelefon.Text <> "" Then
-            System.Diagnostics.Process.Start(txtkuryetelefon.Text)
+            System.Diagnostics.Process.Start("xdg-open", txtkuryetelefon.Text)
         End If
     End Sub
 

@@ -1,0 +1,3 @@
+Public Class frmayarlar
+
+End Class

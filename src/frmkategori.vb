@@ -1,0 +1,3 @@
+Public Class frmkategori
+
+End Class

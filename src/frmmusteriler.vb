@@ -1,0 +1,3 @@
+Public Class frmmusteriler
+
+End Class

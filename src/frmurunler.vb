@@ -1,0 +1,3 @@
+Public Class frmurunler
+
+End Class

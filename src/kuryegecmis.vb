@@ -1,0 +1,3 @@
+Public Class kuryegecmis
+
+End Class

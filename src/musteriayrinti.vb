@@ -1,0 +1,3 @@
+Public Class musteriayrinti
+
+End Class

@@ -1,0 +1,3 @@
+Public Class reklam
+
+End Class
