@@ -136,7 +136,7 @@ Public Class Form7
         Form4.Show()
         Me.Hide()
         Form4.Timer5.Enabled = True
-        Process.Start("https://www.tanitim.example/hakkimizda.php?ps")
+        Process.Start("xdg-open", "https://www.tanitim.example/hakkimizda.php?ps")
         Form4.TopMost = True
         Form4.TopMost = False
 
