@@ -213,7 +213,7 @@ Public Class Form11
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        System.Diagnostics.Process.Start("xdg-open", txtkuryetelefon.Text)
+        System.Diagnostics.Process.Start("xdg-open", """" & txtkuryetelefon.Text & """")
     End Sub
 
     Private Sub ÖnizlemeToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ÖnizlemeToolStripMenuItem3.Click
@@ -231,7 +231,7 @@ Public Class Form11
     Private Sub EWhatsappMesajiGonderToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EWhatsappMesajiGonderToolStripMenuItem.Click
         ' The text is empty when no courier matched during Load or hover.
         If txtkuryetelefon.Text <> "" Then
-            System.Diagnostics.Process.Start("xdg-open", txtkuryetelefon.Text)
+            System.Diagnostics.Process.Start("xdg-open", """" & txtkuryetelefon.Text & """")
         End If
     End Sub
 
