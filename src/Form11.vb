@@ -12,6 +12,8 @@ Public Class Form11
         Label3.Text = oku("firma_adi")
         Label4.Text = oku("firma_telefon") & vbNewLine & oku("firma_adres")
         My.Settings.printer = oku("printer")
+        ' An empty printer means the default printer; Mono refuses an empty printer name.
+        If My.Settings.printer = "" Then My.Settings.printer = PrintDocument1.PrinterSettings.PrinterName
         Me.Width = oku("yazdirformgenislik")
         Panel1.Width = oku("yazdirformgenislik")
         Label10.Text = oku("yazdirformgenislik")
@@ -107,8 +109,9 @@ Public Class Form11
         ' timer decides the receipt width.
         Dim _NewImage As Bitmap = New Bitmap(Panel1.Width, Panel1.Height)
         Panel1.DrawToBitmap(_NewImage, New Rectangle(0, 0, Panel1.Width, Panel1.Height))
-        ' Mono draws the panel without its children, so each visible child is drawn into its place.
-        For Each cocuk As Control In Panel1.Controls
+        ' Mono draws the panel without its children, so each visible child is drawn into its place,
+        ' from the back to the front.
+        For Each cocuk As Control In Panel1.Controls.Cast(Of Control).Reverse()
             If cocuk.Visible Then cocuk.DrawToBitmap(_NewImage, cocuk.Bounds)
         Next
 
@@ -118,7 +121,6 @@ Public Class Form11
         e.Graphics.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.GammaCorrected
         e.Graphics.CompositingMode = System.Drawing.Drawing2D.CompositingMode.SourceCopy
         e.Graphics.DrawImage(_NewImage, 0, 0)
-        e.Graphics.Dispose()
 
         Dim dlg As New PageSetupDialog()
         dlg.Document = PrintDocument1
