@@ -18,10 +18,9 @@ Namespace Global.System.Data.OleDb
             If Sqlite IsNot Nothing Then Throw New InvalidOperationException("The connection is already open.")
             Dim ayrinti As New Common.DbConnectionStringBuilder With {.ConnectionString = baglantiCumlesi}
             ' Jet resolves a relative Data Source against the current directory when it opens.
-            Dim dosya = IO.Path.GetFullPath(CStr(ayrinti("Data Source")))
-            If Not IO.File.Exists(dosya) Then Throw New OleDbException("Could not find file '" & dosya & "'.")
-            Sqlite = New SqliteConnection("Data Source=" & dosya)
-            Sqlite.Open()
+            Dim yeni As New SqliteConnection("Data Source=" & IO.Path.GetFullPath(CStr(ayrinti("Data Source"))) & ";FailIfMissing=True")
+            yeni.Open()
+            Sqlite = yeni
         End Sub
 
         ' Ends the readers that the forms leave open, so that the file is not kept locked.
@@ -32,14 +31,6 @@ Namespace Global.System.Data.OleDb
             AcikOkuyucular.Clear()
             If Sqlite IsNot Nothing Then Sqlite.Close()
             Sqlite = Nothing
-        End Sub
-    End Class
-
-    Public Class OleDbException
-        Inherits Common.DbException
-
-        Public Sub New(message As String)
-            MyBase.New(message)
         End Sub
     End Class
 
@@ -63,7 +54,6 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Private Function SqliteKomutu() As SqliteCommand
-            If baglanti.Sqlite Is Nothing Then Throw New InvalidOperationException("The connection is not open.")
             ' Jet's "delete * from" is SQLite's "delete from".
             Dim komut As New SqliteCommand(Text.RegularExpressions.Regex.Replace(sorgu, "delete\s*\*\s*from", "delete from ", Text.RegularExpressions.RegexOptions.IgnoreCase), baglanti.Sqlite)
             For Each deger In Parameters.Degerler
@@ -102,7 +92,6 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbDataAdapter
-        Private ReadOnly komut As OleDbCommand
         Private ReadOnly baglanti As OleDbConnection
         Private ReadOnly sorgu As String
 

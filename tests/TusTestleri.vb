@@ -8,20 +8,16 @@ Public Class TusTestleri
     End Function
 
     <Fact>
-    Public Sub KopyaKutusuYalnizRakamVeGeriSilmeAlir()
+    Public Sub KopyaVeTelefonKutulariFiltreninReddettiginiAlmaz()
         Dim kutu = Forms.Form11.txtyazdirkopya
         Assert.False(Reddeder(kutu, "3"c))
         Assert.False(Reddeder(kutu, ChrW(8)))
         Assert.True(Reddeder(kutu, "a"c))
         Assert.True(Reddeder(kutu, ","c))
-    End Sub
-
-    <Fact>
-    Public Sub TelefonKutusuRakamGeriSilmeVeVirgulAlir()
-        Dim kutu = Forms.kurye.TextBox2
-        Assert.False(Reddeder(kutu, "5"c))
-        Assert.False(Reddeder(kutu, ChrW(8)))
-        Assert.False(Reddeder(kutu, ","c))
-        Assert.True(Reddeder(kutu, "+"c))
+        Dim telefon = Forms.kurye.TextBox2
+        Assert.False(Reddeder(telefon, "5"c))
+        Assert.False(Reddeder(telefon, ChrW(8)))
+        Assert.False(Reddeder(telefon, ","c))
+        Assert.True(Reddeder(telefon, "+"c))
     End Sub
 End Class
