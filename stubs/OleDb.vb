@@ -53,7 +53,7 @@ Namespace Global.System.Data.OleDb
             baglanti = connection
         End Sub
 
-        Private Function SqliteKomutu() As SqliteCommand
+        Friend Function SqliteKomutu() As SqliteCommand
             ' Jet's "delete * from" is SQLite's "delete from".
             Dim komut As New SqliteCommand(Text.RegularExpressions.Regex.Replace(sorgu, "delete\s*\*\s*from", "delete from ", Text.RegularExpressions.RegexOptions.IgnoreCase), baglanti.Sqlite)
             For Each deger In Parameters.Degerler
@@ -92,16 +92,14 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbDataAdapter
-        Private ReadOnly baglanti As OleDbConnection
-        Private ReadOnly sorgu As String
+        Private ReadOnly komut As OleDbCommand
 
         Public Sub New(selectCommandText As String, selectConnection As OleDbConnection)
-            sorgu = selectCommandText
-            baglanti = selectConnection
+            komut = New OleDbCommand(selectCommandText, selectConnection)
         End Sub
 
         Public Function Fill(dataTable As DataTable) As Integer
-            Return New SqliteDataAdapter(New SqliteCommand(sorgu, baglanti.Sqlite)).Fill(dataTable)
+            Return New SqliteDataAdapter(komut.SqliteKomutu()).Fill(dataTable)
         End Function
     End Class
 End Namespace
