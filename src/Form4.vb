@@ -164,8 +164,9 @@ Public Class Form4
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim sunucuIP As System.Net.IPHostEntry
         sunucuIP = System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName())
-        Label1.Text = ("IP Adresiniz :" + sunucuIP.AddressList.First(Function(a) a.AddressFamily = AddressFamily.InterNetwork).ToString())
-        portdinle.TextBox2.Text = sunucuIP.AddressList.First(Function(a) a.AddressFamily = AddressFamily.InterNetwork).ToString()
+        Dim ipAdresi = sunucuIP.AddressList.First(Function(a) a.AddressFamily = AddressFamily.InterNetwork).ToString()
+        Label1.Text = ("IP Adresiniz :" + ipAdresi)
+        portdinle.TextBox2.Text = ipAdresi
 
     End Sub
 
