@@ -179,6 +179,8 @@ Public Class Form11
         Label10.Text = Me.Width
         ' Height follows the item list. A 100 px Label1 gives a 440 px panel and a 560 px form.
         Panel1.Height = Label1.Height + 340
+        ' Keeps the total right under the item list, where Windows' anchoring puts it; Mono's can leave it higher.
+        Label5.Top = Label1.Bottom
 
         Me.Height = Panel1.Height + 120
     End Sub

@@ -26,6 +26,8 @@ Public Class FisTestleri
         Assert.Equal("120 TL", f.Label5.Text)
         Assert.Equal({"Ayşe", "0555", "Gül Sk. 3"}, {f.Label6.Text, f.Label7.Text, f.Label8.Text})
         Assert.False(f.Label16.Visible)
+        Bekle(1500)
+        Assert.True(f.Label5.Top >= f.Label1.Bottom, f.Label5.Top & " < " & f.Label1.Bottom)
     End Sub
 
     <Fact>
