@@ -89,6 +89,8 @@ Public Class kurye
         End If
     End Sub
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        ' No current row (an empty grid's header was clicked): nothing to load.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         ' A kurye_id of DBNull yields an empty string here, which keeps the form in add mode.
         txtid.Text = DataGridView1.CurrentRow.Cells("kurye_id").Value.ToString
         TextBox1.Text = DataGridView1.CurrentRow.Cells("kurye_adi").Value.ToString
@@ -127,6 +129,8 @@ Public Class kurye
                 tablokuryeler.Clear()
                 temizle()
                 btnsil.Enabled = False
+                Button1.Text = "Kaydet"
+                btnyenikayit.Visible = False
                 Button2.Visible = False
                 listele()
             End If

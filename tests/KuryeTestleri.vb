@@ -55,6 +55,11 @@ Public Class KuryeTestleri
         Assert.Equal("Silmek istediğinize emin misiniz?", Cevapla(Sub() Forms.kurye.btnsil.PerformClick(), DialogResult.Yes))
         Assert.Equal("Veli", Sql("select group_concat(kurye_adi) from kurye"))
         Assert.False(Forms.kurye.btnsil.Enabled)
+        ' After a delete, what is typed next is a new courier, not an update of the deleted one.
+        Forms.kurye.TextBox1.Text = "Can"
+        Forms.kurye.TextBox2.Text = "905557778899"
+        Assert.Equal("Kurye Eklendi", Cevapla(Sub() Forms.kurye.Button1.PerformClick()))
+        Assert.Equal("Veli,Can", Sql("select group_concat(kurye_adi) from kurye"))
     End Sub
 
     <Fact>
