@@ -28,12 +28,13 @@ Public Class frmsiparisler
             saattext = Format(saat, "HH:mm")
 
             ' Sub-items must follow the column order: code (zero-width column), customer, date,
-            ' time, courier, total. Items(a) assumes the list was empty before this call.
-            ListView1.Items.Add(oku("siparis_kodu"))
-            ListView1.Items(a).SubItems.Add(oku("siparis_musteri_adi"))
+            ' time, courier, total; an empty field is an empty sub-item. Items(a) assumes the list
+            ' was empty before this call.
+            ListView1.Items.Add(oku("siparis_kodu") & "")
+            ListView1.Items(a).SubItems.Add(oku("siparis_musteri_adi") & "")
             ListView1.Items(a).SubItems.Add(tarihtext)
             ListView1.Items(a).SubItems.Add(saattext)
-            ListView1.Items(a).SubItems.Add(oku("kurye"))
+            ListView1.Items(a).SubItems.Add(oku("kurye") & "")
             ListView1.Items(a).SubItems.Add(oku("siparis_toplam") & " TL")
             a = a + 1
         End While
@@ -64,7 +65,7 @@ Public Class frmsiparisler
         komut3.Parameters.AddWithValue("@tarih", bugun)
         Dim oku As OleDbDataReader
         oku = komut3.ExecuteReader()
-        Dim a As Integer = 0
+        Dim a As Double = 0
         While (oku.Read() = True)
             a += oku("siparis_toplam")
             Label2.Text = a
@@ -121,7 +122,7 @@ Public Class frmsiparisler
         komut3.Parameters.AddWithValue("@tarih", Label3.Text)
         Dim oku As OleDbDataReader
         oku = komut3.ExecuteReader()
-        Dim a As Integer = 0
+        Dim a As Double = 0
         While (oku.Read() = True)
             a += oku("siparis_toplam")
             Label2.Text = a & " TL"
@@ -149,7 +150,8 @@ Public Class frmsiparisler
                     Dim komut4 As OleDbCommand = New OleDbCommand("SELECT * FROM urunler where urun_id=?  ", baglanti)
                     komut4.Parameters.AddWithValue("@urun", txtsiparisurun.Text)
                     Dim oku2 As OleDbDataReader = komut4.ExecuteReader
-                    oku2.Read()
+                    ' A product no longer in urunler has no stock to take the quantity back.
+                    If Not oku2.Read() Then Continue While
                     ' Puts the ordered quantity back into the product's stock. For example, stock
                     ' 10 plus 3 ordered gives 13.
                     txtstokguncelle.Text = oku2("urun_stok") + oku("siparis_adet")

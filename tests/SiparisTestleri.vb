@@ -14,10 +14,12 @@ Public Class SiparisTestleri
 
     <Fact>
     Public Sub BugunkuSiparislerSiparisBasinaBirSatirListelenir()
+        Sql("insert into siparis(siparis_kodu,siparis_urun,siparis_adet,siparis_toplam,siparis_tarih,siparis_saat,siparis_musteri_adi) values ('C3',2,1,15,'" & Bugun & "','2026-12-16 13:00:00','Can')")
         Forms.frmsiparisler.Show()
-        Dim satir = Assert.Single(Forms.frmsiparisler.ListView1.Items.Cast(Of ListViewItem))
-        Assert.Equal({"A1", "Ayşe", Format(Now, "dd/MM/yyyy"), "12:30", "Ahmet", "70 TL"}, satir.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
-        Assert.Equal("70", Forms.frmsiparisler.Label2.Text)
+        Dim satirlar = Forms.frmsiparisler.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
+        Assert.Equal({"C3", "Can", Format(Now, "dd/MM/yyyy"), "13:00", "", "15 TL"}, satirlar(0))
+        Assert.Equal({"A1", "Ayşe", Format(Now, "dd/MM/yyyy"), "12:30", "Ahmet", "70 TL"}, satirlar(1))
+        Assert.Equal("85", Forms.frmsiparisler.Label2.Text)
     End Sub
 
     <Fact>
@@ -39,6 +41,8 @@ Public Class SiparisTestleri
 
     <Fact>
     Public Sub IptalStokuGeriVerirVeSiparisiSiler()
+        ' Its third item is a product since deleted: nothing to give back, the order goes all the same.
+        Sql("insert into siparis(siparis_kodu,siparis_urun,siparis_adet,siparis_toplam,siparis_tarih,siparis_saat,siparis_musteri_adi,kurye) values ('A1',9,1,70,'" & Bugun & "','2026-12-16 12:30:00','Ayşe','Ahmet')")
         Forms.frmsiparisler.Show()
         Forms.frmsiparisler.ListView1.Items(0).Selected = True
         Olay(Forms.frmsiparisler.ListView1, "OnClick", EventArgs.Empty)
