@@ -42,8 +42,8 @@ Public Class Form12
             musteri_son_siparis = MyReader2("musteri_son_siparis")
             musteri_meslek = MyReader2("musteri_meslek")
             ' The date goes through the hidden TextBox, so it is inserted as its Text string
-            ' rather than as the reader's original value.
-            txttarihaktar.Text = MyReader2("musteri_dtarihi")
+            ' rather than as the reader's original value; an empty date as "".
+            txttarihaktar.Text = MyReader2("musteri_dtarihi") & ""
             tarih = txttarihaktar.Text
             ' The live connection is opened and closed once per row. The backup reader stays open
             ' on its own connection throughout.
@@ -242,10 +242,9 @@ Public Class Form12
 
         End While
         baglantiyedek.Close()
+        ProgressBar1.Value = 100
 
-        ' Value reaches 100 only if the siparis table in the backup has at least one row. If it
-        ' has none, the progress bar stays at 80 or lower, the "Aktarım Bitti" label stays hidden
-        ' and the button stays enabled.
+        ' Value is 100 once the siparis table is done, even when the backup has no order rows.
         If ProgressBar1.Value >= 99 Then
 
             Label4.Visible = True

@@ -15,7 +15,7 @@ Public Class AktarimTestleri
         File.Copy("kayit.mdb", "yedek.mdb")
         Sql("delete from urunler;" &
             "update ayarlar set firma_adi='Yedek Firma', printer='PDF', yazdirformgenislik=320;" &
-            "insert into musteriler(musteri_adi,musteri_telefon,musteri_dtarihi) values ('Ayşe','0555','1990-01-02');" &
+            "insert into musteriler(musteri_adi,musteri_telefon,musteri_dtarihi) values ('Ayşe','0555','1990-01-02'),('Can','0556',null);" &
             "insert into urunler(urun_adi,urun_kategori,urun_fiyat,urun_stok) values ('Pide','Fırın',50,8);" &
             "insert into urun_kategori(kategori_adi,kategori_sira) values ('Fırın',1);" &
             "insert into siparis(siparis_kodu,siparis_adet,siparis_toplam,siparis_tarih,siparis_saat,kurye) values ('Y1',2,100,'2026/12/01','2026-12-01 10:00:00','Ahmet')", "yedek.mdb")
@@ -23,7 +23,7 @@ Public Class AktarimTestleri
         Forms.Form12.Button1.PerformClick()
         Assert.True(Forms.Form12.Label4.Visible)
         Assert.False(Forms.Form12.Button1.Enabled)
-        Assert.Equal("Ayşe", Sql("select musteri_adi from musteriler"))
+        Assert.Equal("Ayşe|1990-01-02,Can|", Sql("select group_concat(musteri_adi||'|'||musteri_dtarihi) from musteriler"))
         Assert.Equal("Pide", Sql("select group_concat(urun_adi) from urunler"))
         Assert.Equal(8L, Sql("select urun_stok from urunler"))
         Assert.Equal("Fırın", Sql("select kategori_adi from urun_kategori"))
