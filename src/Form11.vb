@@ -36,10 +36,11 @@ Public Class Form11
         Dim oku1 As OleDbDataReader
         oku1 = komut1.ExecuteReader
         While oku1.Read
-            ' The discount box is overwritten only for non-null values. A row with a null discount
-            ' therefore takes whichever branch the last non-null discount chose.
+            ' A row with a null discount is printed without one.
             If Not IsDBNull(oku1("urun_indirim")) Then
                 txtindirimkontrol.Text = oku1("urun_indirim")
+            Else
+                txtindirimkontrol.Text = ""
             End If
             If txtindirimkontrol.Text <> "" And txtindirimkontrol.Text <> "0" Then
                 Label1.Text = Label1.Text & oku1("siparis_adet") & " x " & oku1("siparis_urun_adi") & " - " & oku1("siparis_urun_fiyat") & " TL " & " %" & oku1("urun_indirim") & " İndirim " & vbNewLine & " - " & oku1("urun_ozellik") & vbNewLine & "---------------------------------------" & vbNewLine
@@ -121,15 +122,16 @@ Public Class Form11
         e.Graphics.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.GammaCorrected
         e.Graphics.CompositingMode = System.Drawing.Drawing2D.CompositingMode.SourceCopy
         e.Graphics.DrawImage(_NewImage, 0, 0)
+        _NewImage.Dispose()
 
         Dim dlg As New PageSetupDialog()
         dlg.Document = PrintDocument1
     End Sub
     Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         PrintDocument1.PrinterSettings.PrinterName = My.Settings.printer
-        ' CInt throws on an empty box. The KeyPress filter keeps out non-digits but not an empty
-        ' value.
-        PrintDocument1.PrinterSettings.Copies = CInt(txtyazdirkopya.Text)
+        ' The KeyPress filter keeps out non-digits but not an empty value, which keeps the default
+        ' copy count.
+        If txtyazdirkopya.Text <> "" Then PrintDocument1.PrinterSettings.Copies = CInt(txtyazdirkopya.Text)
         PrintDocument1.DefaultPageSettings.Margins = New Printing.Margins(0, 0, 0, 0)
         PrintDocument1.Print()
         baglanti.Open()
@@ -217,7 +219,10 @@ Public Class Form11
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        System.Diagnostics.Process.Start("xdg-open", """" & txtkuryetelefon.Text & """")
+        ' The text is empty when no courier matched during Load or hover.
+        If txtkuryetelefon.Text <> "" Then
+            System.Diagnostics.Process.Start("xdg-open", """" & txtkuryetelefon.Text & """")
+        End If
     End Sub
 
     Private Sub ÖnizlemeToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ÖnizlemeToolStripMenuItem3.Click

@@ -42,16 +42,18 @@ Public Class FisTestleri
         Assert.Equal(f.txtkuryetelefon.Text & vbLf, File.ReadAllText("acilan-adresler.txt"))
     End Sub
 
-    <Fact>
-    Public Sub KopyaIleYazdirmaGenisligiSaklarVeKapatir()
+    <Theory>
+    <InlineData("2", 2)>
+    <InlineData("", 1)>
+    Public Sub KopyaIleYazdirmaGenisligiSaklarVeKapatir(kopya As String, beklenen As Integer)
         Dim pdfKlasoru = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim onceki = If(Directory.Exists(pdfKlasoru), Directory.GetFiles(pdfKlasoru).Length, 0)
         Dim f = Forms.Form11
         f.Width = 420
         Bekle(3000, Function() f.Label10.Text = "420")
-        f.txtyazdirkopya.Text = "2"
+        f.txtyazdirkopya.Text = kopya
         f.Button1.PerformClick()
-        Assert.Equal(2, f.PrintDocument1.PrinterSettings.Copies)
+        Assert.Equal(beklenen, f.PrintDocument1.PrinterSettings.Copies)
         Assert.True(f.IsDisposed)
         Assert.Equal(420L, Sql("select yazdirformgenislik from ayarlar"))
         Bekle(20000, Function() Directory.Exists(pdfKlasoru) AndAlso Directory.GetFiles(pdfKlasoru).Length > onceki)
