@@ -12,8 +12,8 @@ Public Class Form8
             sb.Append("https://maps.google.com/maps?q=")
             ' An empty address leaves q empty, so the map page opens without a search.
             If TextBox1.Text <> "" Then
-                ' For example, Ankara is sent as maps?q=Ankara,+ with no further encoding.
-                sb.Append(query + ",+")
+                ' For example, Ankara is sent as maps?q=Ankara,+ and Gül Sk. 3 as maps?q=G%C3%BCl%20Sk.%203,+.
+                sb.Append(Uri.EscapeDataString(query) + ",+")
             End If
             WebBrowser1.Navigate(sb.ToString())
         Catch ex As Exception
