@@ -219,10 +219,7 @@ Public Class Form11
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        ' The text is empty when no courier matched during Load or hover.
-        If txtkuryetelefon.Text <> "" Then
-            System.Diagnostics.Process.Start("xdg-open", """" & txtkuryetelefon.Text & """")
-        End If
+        EWhatsappMesajiGonderToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub ÖnizlemeToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ÖnizlemeToolStripMenuItem3.Click

@@ -238,7 +238,6 @@ Public Class Form12
             komut5_4.Parameters.AddWithValue("?", urun_indirim)
             komut5_4.ExecuteNonQuery()
             baglantiana.Close()
-            ProgressBar1.Value = 100
 
         End While
         baglantiyedek.Close()

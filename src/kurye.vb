@@ -127,11 +127,8 @@ Public Class kurye
                 sil.ExecuteNonQuery()
                 baglanti.Close()
                 tablokuryeler.Clear()
-                temizle()
-                btnsil.Enabled = False
-                Button1.Text = "Kaydet"
-                btnyenikayit.Visible = False
-                Button2.Visible = False
+                ' Back to add mode, as "Yeni Kurye" does.
+                btnyenikayit_Click(sender, e)
                 listele()
             End If
         End If
