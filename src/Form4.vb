@@ -56,7 +56,7 @@ Public Class Form4
     End Sub
 
 
-    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form4_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Not Form7.TextBox1.Text = "" Then
             On Error Resume Next
             Dim vt As New Net.WebClient

@@ -40,7 +40,7 @@ Public Class frmsiparisler
         End While
         baglanti.Close()
     End Sub
-    Private Sub frmmusteriler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmsiparisler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Both ends are set to today, so the first listing shows only today's orders.
         TextBox4.Text = Format(DateTime.Now, "yyyy/MM/dd")
