@@ -23,12 +23,12 @@ Public Class Form4
         Dim sqlcmd As New OleDbCommand("SELECT * FROM ayarlar ", baglanti)
         Dim sqlOkuyucu As OleDbDataReader = sqlcmd.ExecuteReader
         sqlOkuyucu.Read()
-        Dim xxx = sqlOkuyucu("arkaplan")
+        Dim arkaplan = sqlOkuyucu("arkaplan")
         On Error Resume Next
-        TextBox1.Text = xxx
+        TextBox1.Text = arkaplan
         If TextBox1.Text = "" Then
         Else
-            Me.BackgroundImage = Image.FromFile(xxx)
+            Me.BackgroundImage = Image.FromFile(arkaplan)
             Me.BackgroundImageLayout = ImageLayout.Stretch
         End If
 
@@ -71,10 +71,10 @@ Public Class Form4
 
                 On Error Resume Next
                 baglanti.Open()
-                Dim adi As New OleDbCommand("update urunler set urun_stok=? where urun_id=?", baglanti)
-                adi.Parameters.AddWithValue("?", Form1.ListView1.Items(pakets).SubItems(5).Text)
-                adi.Parameters.AddWithValue("?", Form1.ListView1.Items(pakets).Text)
-                adi.ExecuteNonQuery()
+                Dim stokguncelle As New OleDbCommand("update urunler set urun_stok=? where urun_id=?", baglanti)
+                stokguncelle.Parameters.AddWithValue("?", Form1.ListView1.Items(pakets).SubItems(5).Text)
+                stokguncelle.Parameters.AddWithValue("?", Form1.ListView1.Items(pakets).Text)
+                stokguncelle.ExecuteNonQuery()
                 baglanti.Close()
             Next
 
