@@ -22,45 +22,45 @@ Public Class Form12
         ' Each table is emptied just before its rows are copied. If a later step throws, the
         ' tables already done hold the backup data and the remaining tables keep their live rows.
         baglantiana.Open()
-        Dim komut10 As New OleDb.OleDbCommand("delete *from musteriler ", baglantiana)
-        komut10.ExecuteNonQuery()
+        Dim musterisil As New OleDb.OleDbCommand("delete *from musteriler ", baglantiana)
+        musterisil.ExecuteNonQuery()
         baglantiana.Close()
 
         baglantiyedek.Open()
-        Dim komut As New OleDb.OleDbCommand("select * from musteriler  ", baglantiyedek)
-        Dim MyReader2 As OleDb.OleDbDataReader = komut.ExecuteReader
+        Dim musterisec As New OleDb.OleDbCommand("select * from musteriler  ", baglantiyedek)
+        Dim musterioku As OleDb.OleDbDataReader = musterisec.ExecuteReader
         Dim musteri_adi, musteri_adres, musteri_meslek, musteri_son_siparis, musteri_bilgi
         Dim musteri_telefon, musteri_email, musteri_telefon2
         Dim tarih As String
-        While MyReader2.Read
-            musteri_adi = MyReader2("musteri_adi")
-            musteri_telefon = MyReader2("musteri_telefon")
-            musteri_telefon2 = MyReader2("musteri_telefon2")
-            musteri_email = MyReader2("musteri_email")
-            musteri_adres = MyReader2("musteri_adres")
-            musteri_bilgi = MyReader2("musteri_bilgi")
-            musteri_son_siparis = MyReader2("musteri_son_siparis")
-            musteri_meslek = MyReader2("musteri_meslek")
+        While musterioku.Read
+            musteri_adi = musterioku("musteri_adi")
+            musteri_telefon = musterioku("musteri_telefon")
+            musteri_telefon2 = musterioku("musteri_telefon2")
+            musteri_email = musterioku("musteri_email")
+            musteri_adres = musterioku("musteri_adres")
+            musteri_bilgi = musterioku("musteri_bilgi")
+            musteri_son_siparis = musterioku("musteri_son_siparis")
+            musteri_meslek = musterioku("musteri_meslek")
             ' The date goes through the hidden TextBox, so it is inserted as its Text string
             ' rather than as the reader's original value; an empty date as "".
-            txttarihaktar.Text = MyReader2("musteri_dtarihi") & ""
+            txttarihaktar.Text = musterioku("musteri_dtarihi") & ""
             tarih = txttarihaktar.Text
             ' The live connection is opened and closed once per row. The backup reader stays open
             ' on its own connection throughout.
             baglantiana.Open()
             ' OleDb parameters are positional. The AddWithValue calls must follow the same order
             ' as the column list, because the "?" names are ignored.
-            Dim komut5 As New OleDb.OleDbCommand("insert into musteriler(musteri_adi,musteri_telefon,musteri_telefon2,musteri_email,musteri_adres,musteri_bilgi,musteri_son_siparis,musteri_meslek,musteri_dtarihi) values (?,?,?,?,?,?,?,?,?) ", baglantiana)
-            komut5.Parameters.AddWithValue("?", musteri_adi)
-            komut5.Parameters.AddWithValue("?", musteri_telefon)
-            komut5.Parameters.AddWithValue("?", musteri_telefon2)
-            komut5.Parameters.AddWithValue("?", musteri_email)
-            komut5.Parameters.AddWithValue("?", musteri_adres)
-            komut5.Parameters.AddWithValue("?", musteri_bilgi)
-            komut5.Parameters.AddWithValue("?", musteri_son_siparis)
-            komut5.Parameters.AddWithValue("?", musteri_meslek)
-            komut5.Parameters.AddWithValue("?", tarih)
-            komut5.ExecuteNonQuery()
+            Dim musteriekle As New OleDb.OleDbCommand("insert into musteriler(musteri_adi,musteri_telefon,musteri_telefon2,musteri_email,musteri_adres,musteri_bilgi,musteri_son_siparis,musteri_meslek,musteri_dtarihi) values (?,?,?,?,?,?,?,?,?) ", baglantiana)
+            musteriekle.Parameters.AddWithValue("?", musteri_adi)
+            musteriekle.Parameters.AddWithValue("?", musteri_telefon)
+            musteriekle.Parameters.AddWithValue("?", musteri_telefon2)
+            musteriekle.Parameters.AddWithValue("?", musteri_email)
+            musteriekle.Parameters.AddWithValue("?", musteri_adres)
+            musteriekle.Parameters.AddWithValue("?", musteri_bilgi)
+            musteriekle.Parameters.AddWithValue("?", musteri_son_siparis)
+            musteriekle.Parameters.AddWithValue("?", musteri_meslek)
+            musteriekle.Parameters.AddWithValue("?", tarih)
+            musteriekle.ExecuteNonQuery()
             baglantiana.Close()
             ' Progress moves in fixed steps of 20 per table, not per row. An empty backup table
             ' leaves the bar at its previous value.
@@ -72,31 +72,31 @@ Public Class Form12
         'ürünler
 
         baglantiana.Open()
-        Dim komut8 As New OleDb.OleDbCommand("delete *from urunler ", baglantiana)
-        komut8.ExecuteNonQuery()
+        Dim urunsil As New OleDb.OleDbCommand("delete *from urunler ", baglantiana)
+        urunsil.ExecuteNonQuery()
         baglantiana.Close()
 
         baglantiyedek.Open()
-        Dim komut_1 As New OleDb.OleDbCommand("select * from urunler  ", baglantiyedek)
-        Dim MyReader2_1 As OleDb.OleDbDataReader = komut_1.ExecuteReader
+        Dim urunsec As New OleDb.OleDbCommand("select * from urunler  ", baglantiyedek)
+        Dim urunoku As OleDb.OleDbDataReader = urunsec.ExecuteReader
         Dim urun_adi, urun_kategori, urun_fiyat, urun_stok, urun_aciklama, urun_barkod
-        While MyReader2_1.Read
-            urun_adi = MyReader2_1("urun_adi")
-            urun_kategori = MyReader2_1("urun_kategori")
-            urun_fiyat = MyReader2_1("urun_fiyat")
-            urun_stok = MyReader2_1("urun_stok")
-            urun_aciklama = MyReader2_1("urun_aciklama")
-            urun_barkod = MyReader2_1("urun_barkod")
+        While urunoku.Read
+            urun_adi = urunoku("urun_adi")
+            urun_kategori = urunoku("urun_kategori")
+            urun_fiyat = urunoku("urun_fiyat")
+            urun_stok = urunoku("urun_stok")
+            urun_aciklama = urunoku("urun_aciklama")
+            urun_barkod = urunoku("urun_barkod")
 
             baglantiana.Open()
-            Dim komut5_1 As New OleDb.OleDbCommand("insert into urunler(urun_adi,urun_kategori,urun_fiyat,urun_stok,urun_aciklama,urun_barkod) values (?,?,?,?,?,?) ", baglantiana)
-            komut5_1.Parameters.AddWithValue("?", urun_adi)
-            komut5_1.Parameters.AddWithValue("?", urun_kategori)
-            komut5_1.Parameters.AddWithValue("?", urun_fiyat)
-            komut5_1.Parameters.AddWithValue("?", urun_stok)
-            komut5_1.Parameters.AddWithValue("?", urun_aciklama)
-            komut5_1.Parameters.AddWithValue("?", urun_barkod)
-            komut5_1.ExecuteNonQuery()
+            Dim urunekle As New OleDb.OleDbCommand("insert into urunler(urun_adi,urun_kategori,urun_fiyat,urun_stok,urun_aciklama,urun_barkod) values (?,?,?,?,?,?) ", baglantiana)
+            urunekle.Parameters.AddWithValue("?", urun_adi)
+            urunekle.Parameters.AddWithValue("?", urun_kategori)
+            urunekle.Parameters.AddWithValue("?", urun_fiyat)
+            urunekle.Parameters.AddWithValue("?", urun_stok)
+            urunekle.Parameters.AddWithValue("?", urun_aciklama)
+            urunekle.Parameters.AddWithValue("?", urun_barkod)
+            urunekle.ExecuteNonQuery()
             baglantiana.Close()
             ProgressBar1.Value = 40
 
@@ -105,23 +105,23 @@ Public Class Form12
 
         'kategori
         baglantiana.Open()
-        Dim komut7 As New OleDb.OleDbCommand("delete *from urun_kategori ", baglantiana)
-        komut7.ExecuteNonQuery()
+        Dim kategorisil As New OleDb.OleDbCommand("delete *from urun_kategori ", baglantiana)
+        kategorisil.ExecuteNonQuery()
         baglantiana.Close()
 
         baglantiyedek.Open()
-        Dim komut2 As New OleDb.OleDbCommand("select * from urun_kategori  ", baglantiyedek)
-        Dim MyReader2_2 As OleDb.OleDbDataReader = komut2.ExecuteReader
+        Dim kategorisec As New OleDb.OleDbCommand("select * from urun_kategori  ", baglantiyedek)
+        Dim kategorioku As OleDb.OleDbDataReader = kategorisec.ExecuteReader
         Dim kategori_adi, kategori_sira
-        While MyReader2_2.Read
-            kategori_adi = MyReader2_2("kategori_adi")
-            kategori_sira = MyReader2_2("kategori_sira")
+        While kategorioku.Read
+            kategori_adi = kategorioku("kategori_adi")
+            kategori_sira = kategorioku("kategori_sira")
 
             baglantiana.Open()
-            Dim komut5_2 As New OleDb.OleDbCommand("insert into urun_kategori(kategori_adi,kategori_sira) values (?,?) ", baglantiana)
-            komut5_2.Parameters.AddWithValue("?", kategori_adi)
-            komut5_2.Parameters.AddWithValue("?", kategori_sira)
-            komut5_2.ExecuteNonQuery()
+            Dim kategoriekle As New OleDb.OleDbCommand("insert into urun_kategori(kategori_adi,kategori_sira) values (?,?) ", baglantiana)
+            kategoriekle.Parameters.AddWithValue("?", kategori_adi)
+            kategoriekle.Parameters.AddWithValue("?", kategori_sira)
+            kategoriekle.ExecuteNonQuery()
             baglantiana.Close()
             ProgressBar1.Value = 60
 
@@ -131,43 +131,43 @@ Public Class Form12
         'Ayarlar
 
         baglantiana.Open()
-        Dim komut6_2 As New OleDb.OleDbCommand("delete *from ayarlar ", baglantiana)
-        komut6_2.ExecuteNonQuery()
+        Dim ayarsil As New OleDb.OleDbCommand("delete *from ayarlar ", baglantiana)
+        ayarsil.ExecuteNonQuery()
         baglantiana.Close()
 
         baglantiyedek.Open()
-        Dim komut2_3 As New OleDb.OleDbCommand("select * from ayarlar ", baglantiyedek)
-        Dim MyReader2_3 As OleDb.OleDbDataReader = komut2_3.ExecuteReader
+        Dim ayarsec As New OleDb.OleDbCommand("select * from ayarlar ", baglantiyedek)
+        Dim ayaroku As OleDb.OleDbDataReader = ayarsec.ExecuteReader
         Dim ayar_id As Integer
         Dim firma_adi, firma_telefon, firma_adres, printer, durum, kadi, sifre, hatirla, yazdirformgenislik
-        While MyReader2_3.Read
-            firma_adi = MyReader2_3("firma_adi")
-            firma_telefon = MyReader2_3("firma_telefon")
-            firma_adres = MyReader2_3("firma_adres")
-            printer = MyReader2_3("printer")
-            durum = MyReader2_3("durum")
-            kadi = MyReader2_3("kadi")
-            sifre = MyReader2_3("sifre")
-            hatirla = MyReader2_3("hatirla")
-            yazdirformgenislik = MyReader2_3("yazdirformgenislik")
+        While ayaroku.Read
+            firma_adi = ayaroku("firma_adi")
+            firma_telefon = ayaroku("firma_telefon")
+            firma_adres = ayaroku("firma_adres")
+            printer = ayaroku("printer")
+            durum = ayaroku("durum")
+            kadi = ayaroku("kadi")
+            sifre = ayaroku("sifre")
+            hatirla = ayaroku("hatirla")
+            yazdirformgenislik = ayaroku("yazdirformgenislik")
 
             ' Every settings row is inserted with ayar_id 1. The backup's own id column is never
             ' read, so more than one backup row gives several rows with the same id.
             ayar_id = 1
 
             baglantiana.Open()
-            Dim komut5_3 As New OleDb.OleDbCommand("insert into ayarlar(ayar_id,firma_adi,firma_telefon,firma_adres,printer,durum,kadi,sifre,hatirla,yazdirformgenislik) values (?,?,?,?,?,?,?,?,?,?) ", baglantiana)
-            komut5_3.Parameters.AddWithValue("?", ayar_id)
-            komut5_3.Parameters.AddWithValue("?", firma_adi)
-            komut5_3.Parameters.AddWithValue("?", firma_telefon)
-            komut5_3.Parameters.AddWithValue("?", firma_adres)
-            komut5_3.Parameters.AddWithValue("?", printer)
-            komut5_3.Parameters.AddWithValue("?", durum)
-            komut5_3.Parameters.AddWithValue("?", kadi)
-            komut5_3.Parameters.AddWithValue("?", sifre)
-            komut5_3.Parameters.AddWithValue("?", hatirla)
-            komut5_3.Parameters.AddWithValue("?", yazdirformgenislik)
-            komut5_3.ExecuteNonQuery()
+            Dim ayarekle As New OleDb.OleDbCommand("insert into ayarlar(ayar_id,firma_adi,firma_telefon,firma_adres,printer,durum,kadi,sifre,hatirla,yazdirformgenislik) values (?,?,?,?,?,?,?,?,?,?) ", baglantiana)
+            ayarekle.Parameters.AddWithValue("?", ayar_id)
+            ayarekle.Parameters.AddWithValue("?", firma_adi)
+            ayarekle.Parameters.AddWithValue("?", firma_telefon)
+            ayarekle.Parameters.AddWithValue("?", firma_adres)
+            ayarekle.Parameters.AddWithValue("?", printer)
+            ayarekle.Parameters.AddWithValue("?", durum)
+            ayarekle.Parameters.AddWithValue("?", kadi)
+            ayarekle.Parameters.AddWithValue("?", sifre)
+            ayarekle.Parameters.AddWithValue("?", hatirla)
+            ayarekle.Parameters.AddWithValue("?", yazdirformgenislik)
+            ayarekle.ExecuteNonQuery()
             baglantiana.Close()
             ProgressBar1.Value = 80
 
@@ -177,13 +177,13 @@ Public Class Form12
 
         'siparişler
         baglantiana.Open()
-        Dim komut3 As New OleDb.OleDbCommand("delete *from siparis ", baglantiana)
-        komut3.ExecuteNonQuery()
+        Dim siparissil As New OleDb.OleDbCommand("delete *from siparis ", baglantiana)
+        siparissil.ExecuteNonQuery()
         baglantiana.Close()
 
         baglantiyedek.Open()
-        Dim komut4 As New OleDb.OleDbCommand("select * from siparis  ", baglantiyedek)
-        Dim MyReader3 As OleDb.OleDbDataReader = komut4.ExecuteReader
+        Dim siparissec As New OleDb.OleDbCommand("select * from siparis  ", baglantiyedek)
+        Dim siparisoku As OleDb.OleDbDataReader = siparissec.ExecuteReader
         Dim siparis_urun, siparis_adet, siparis_urun_fiyat, siparis_toplam, siparis_tarih
         Dim siparis_musteri, siparis_kodu
         Dim siparis_urun_adi, siparis_musteri_adi
@@ -191,7 +191,7 @@ Public Class Form12
         Dim kurye, urun_indirim
 
 
-        While MyReader3.Read
+        While siparisoku.Read
 
             ' From here to the end of the procedure, any runtime error is skipped and execution
             ' goes on with the next statement. If a column read fails, its variable keeps the
@@ -199,44 +199,44 @@ Public Class Form12
             ' silently.
             On Error Resume Next
 
-            siparis_urun = MyReader3("siparis_urun")
-            siparis_adet = MyReader3("siparis_adet")
-            siparis_urun_fiyat = MyReader3("siparis_urun_fiyat")
-            siparis_toplam = MyReader3("siparis_toplam")
-            siparis_tarih = MyReader3("siparis_tarih")
-            siparis_musteri = MyReader3("siparis_musteri")
-            siparis_kodu = MyReader3("siparis_kodu")
-            siparis_urun_adi = MyReader3("siparis_urun_adi")
-            siparis_musteri_adi = MyReader3("siparis_musteri_adi")
-            siparis_adres = MyReader3("siparis_adres")
-            siparis_telefon = MyReader3("siparis_telefon")
-            urun_ozellik = MyReader3("urun_ozellik")
-            siparis_saat = MyReader3("siparis_saat")
-            siparis_odeme = MyReader3("siparis_odeme")
-            kurye = MyReader3("kurye")
-            urun_indirim = MyReader3("urun_indirim")
+            siparis_urun = siparisoku("siparis_urun")
+            siparis_adet = siparisoku("siparis_adet")
+            siparis_urun_fiyat = siparisoku("siparis_urun_fiyat")
+            siparis_toplam = siparisoku("siparis_toplam")
+            siparis_tarih = siparisoku("siparis_tarih")
+            siparis_musteri = siparisoku("siparis_musteri")
+            siparis_kodu = siparisoku("siparis_kodu")
+            siparis_urun_adi = siparisoku("siparis_urun_adi")
+            siparis_musteri_adi = siparisoku("siparis_musteri_adi")
+            siparis_adres = siparisoku("siparis_adres")
+            siparis_telefon = siparisoku("siparis_telefon")
+            urun_ozellik = siparisoku("urun_ozellik")
+            siparis_saat = siparisoku("siparis_saat")
+            siparis_odeme = siparisoku("siparis_odeme")
+            kurye = siparisoku("kurye")
+            urun_indirim = siparisoku("urun_indirim")
 
             On Error Resume Next
 
             baglantiana.Open()
-            Dim komut5_4 As New OleDb.OleDbCommand("insert into siparis(siparis_urun,siparis_adet,siparis_urun_fiyat,siparis_toplam,siparis_tarih,siparis_musteri,siparis_kodu,siparis_urun_adi,siparis_musteri_adi,siparis_adres,siparis_telefon,urun_ozellik,siparis_saat,siparis_odeme,kurye,urun_indirim) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?) ", baglantiana)
-            komut5_4.Parameters.AddWithValue("?", siparis_urun)
-            komut5_4.Parameters.AddWithValue("?", siparis_adet)
-            komut5_4.Parameters.AddWithValue("?", siparis_urun_fiyat)
-            komut5_4.Parameters.AddWithValue("?", siparis_toplam)
-            komut5_4.Parameters.AddWithValue("?", siparis_tarih)
-            komut5_4.Parameters.AddWithValue("?", siparis_musteri)
-            komut5_4.Parameters.AddWithValue("?", siparis_kodu)
-            komut5_4.Parameters.AddWithValue("?", siparis_urun_adi)
-            komut5_4.Parameters.AddWithValue("?", siparis_musteri_adi)
-            komut5_4.Parameters.AddWithValue("?", siparis_adres)
-            komut5_4.Parameters.AddWithValue("?", siparis_telefon)
-            komut5_4.Parameters.AddWithValue("?", urun_ozellik)
-            komut5_4.Parameters.AddWithValue("?", siparis_saat)
-            komut5_4.Parameters.AddWithValue("?", siparis_odeme)
-            komut5_4.Parameters.AddWithValue("?", kurye)
-            komut5_4.Parameters.AddWithValue("?", urun_indirim)
-            komut5_4.ExecuteNonQuery()
+            Dim siparisekle As New OleDb.OleDbCommand("insert into siparis(siparis_urun,siparis_adet,siparis_urun_fiyat,siparis_toplam,siparis_tarih,siparis_musteri,siparis_kodu,siparis_urun_adi,siparis_musteri_adi,siparis_adres,siparis_telefon,urun_ozellik,siparis_saat,siparis_odeme,kurye,urun_indirim) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?) ", baglantiana)
+            siparisekle.Parameters.AddWithValue("?", siparis_urun)
+            siparisekle.Parameters.AddWithValue("?", siparis_adet)
+            siparisekle.Parameters.AddWithValue("?", siparis_urun_fiyat)
+            siparisekle.Parameters.AddWithValue("?", siparis_toplam)
+            siparisekle.Parameters.AddWithValue("?", siparis_tarih)
+            siparisekle.Parameters.AddWithValue("?", siparis_musteri)
+            siparisekle.Parameters.AddWithValue("?", siparis_kodu)
+            siparisekle.Parameters.AddWithValue("?", siparis_urun_adi)
+            siparisekle.Parameters.AddWithValue("?", siparis_musteri_adi)
+            siparisekle.Parameters.AddWithValue("?", siparis_adres)
+            siparisekle.Parameters.AddWithValue("?", siparis_telefon)
+            siparisekle.Parameters.AddWithValue("?", urun_ozellik)
+            siparisekle.Parameters.AddWithValue("?", siparis_saat)
+            siparisekle.Parameters.AddWithValue("?", siparis_odeme)
+            siparisekle.Parameters.AddWithValue("?", kurye)
+            siparisekle.Parameters.AddWithValue("?", urun_indirim)
+            siparisekle.ExecuteNonQuery()
             baglantiana.Close()
 
         End While
