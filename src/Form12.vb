@@ -216,8 +216,6 @@ Public Class Form12
             kurye = siparisoku("kurye")
             urun_indirim = siparisoku("urun_indirim")
 
-            On Error Resume Next
-
             baglantiana.Open()
             Dim siparisekle As New OleDb.OleDbCommand("insert into siparis(siparis_urun,siparis_adet,siparis_urun_fiyat,siparis_toplam,siparis_tarih,siparis_musteri,siparis_kodu,siparis_urun_adi,siparis_musteri_adi,siparis_adres,siparis_telefon,urun_ozellik,siparis_saat,siparis_odeme,kurye,urun_indirim) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?) ", baglantiana)
             siparisekle.Parameters.AddWithValue("?", siparis_urun)
