@@ -67,8 +67,6 @@ Public Class Form11
         Dim oku2 As OleDbDataReader
         oku2 = komut2.ExecuteReader
         oku2.Read()
-        Dim tarihsonuc As Object
-        tarihsonuc = oku2("siparis_tarih")
         Dim tarihtemp As Date = oku2("siparis_saat")
         ' With hour 14 and minute 7 on day 5 of month 3, this gives 05/03/yyyy 14:07. The / is
         ' replaced by the current culture's date separator.
@@ -123,9 +121,6 @@ Public Class Form11
         e.Graphics.CompositingMode = System.Drawing.Drawing2D.CompositingMode.SourceCopy
         e.Graphics.DrawImage(_NewImage, 0, 0)
         _NewImage.Dispose()
-
-        Dim dlg As New PageSetupDialog()
-        dlg.Document = PrintDocument1
     End Sub
     Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         PrintDocument1.PrinterSettings.PrinterName = My.Settings.printer

@@ -88,8 +88,7 @@ Public Class frmsiparisler
         If ComboBox1.Text = "Son 1 Yıla Ait Siparişler" Then TextBox2.Text = -366
 
         Dim tarih As Date = DateTime.Now
-        Dim d2 = TextBox2.Text
-        Dim tarih2 = DateAdd("d", Val(d2), tarih)
+        Dim tarih2 = DateAdd("d", Val(TextBox2.Text), tarih)
 
         TextBox1.Text = Format(tarih2, "yyyy/MM/dd")
         ' Must be cleared first, because listele indexes new rows from zero.
