@@ -203,8 +203,8 @@ Public Class Form11
     End Sub
 
     Private Sub txtyazdirkopya_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtyazdirkopya.KeyPress
-        ' Chr(8) is backspace, allowed so digits can be deleted.
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) Then
+        ' Backspace is allowed so digits can be deleted.
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
     End Sub
